@@ -230,7 +230,7 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     ''' Lists every code of the chosen classification and updates the Alt+M hint to name the other
     ''' one.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged, RadioISIC.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioISIC.CheckedChanged
 
         Dim conn As OleDbConnection = getConnection()
         Dim source As DataSet = New DataSet
