@@ -1,6 +1,4 @@
 Public Class ToggleTests
-    Public Const WM_HOTKEY As Integer = &H312
-
     ' One press hides the saved lists and grows the main area by their height; the next takes it back.
     Private Sub AssertToggles(ByVal form As Form1, ByVal press As Action)
         Dim height As Integer = form.SplitContainer1.Height
@@ -21,17 +19,17 @@ Public Class ToggleTests
 
     <Fact>
     Sub AltSHidesAndShowsTheSavedLists()
-        WithForm(Sub(form) AssertToggles(form, Sub() Send(form, WM_HOTKEY, 200)))
+        WithForm(Sub(form) AssertToggles(form, Sub() Send(form, Form1.WM_HOTKEY, 200)))
     End Sub
 
     <Fact>
     Sub AltMSwitchesTheClassificationBothWays()
         WithForm(Sub(form)
-                     Send(form, WM_HOTKEY, 100)
+                     Send(form, Form1.WM_HOTKEY, 100)
                      Assert.True(form.RadioISIC.Checked)
                      Assert.Equal({"0111", "0144", "1050", "8510"}, Codes(form.grid1))
                      Assert.Contains("ажил мэргэжлийн", form.Label2.Text)
-                     Send(form, WM_HOTKEY, 100)
+                     Send(form, Form1.WM_HOTKEY, 100)
                      Assert.True(form.RadioISCO.Checked)
                      Assert.Equal({"221101", "221102", "234101", "612101"}, Codes(form.grid1))
                      Assert.Contains("үйл ажиллагааны салбарын", form.Label2.Text)
