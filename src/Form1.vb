@@ -26,13 +26,14 @@ Public Class Form1
         'Executes SQL and returns affected records
         'Returns -1 if error occurs
         Try
-            Dim conn As OleDbConnection = getConnection()
-            Dim cmd As OleDbCommand
-            conn.Open()
-            cmd = New OleDbCommand(sSQL, conn)
-            Dim lTotal As Long = cmd.ExecuteNonQuery()
-            conn.Close()
-            Return (lTotal)
+            Using conn As OleDbConnection = getConnection()
+                Dim cmd As OleDbCommand
+                conn.Open()
+                cmd = New OleDbCommand(sSQL, conn)
+                Dim lTotal As Long = cmd.ExecuteNonQuery()
+                conn.Close()
+                Return (lTotal)
+            End Using
         Catch ex As Exception
             MsgBox("Мэдээллийн санд алдаа гарлаа!!! Та програмисттай холбогдоно уу!" & vbCr & ex.Message)
             Return (-1)
@@ -43,16 +44,17 @@ Public Class Form1
     'Returns -1 if error occurs
     Private Function ExecuteSQLWithParams(ByVal sSQL As String, ByVal ParamArray values() As Object) As Long
         Try
-            Dim conn As OleDbConnection = getConnection()
-            Dim cmd As OleDbCommand
-            conn.Open()
-            cmd = New OleDbCommand(sSQL, conn)
-            For Each value As Object In values
-                cmd.Parameters.AddWithValue("?", value)
-            Next
-            Dim lTotal As Long = cmd.ExecuteNonQuery()
-            conn.Close()
-            Return (lTotal)
+            Using conn As OleDbConnection = getConnection()
+                Dim cmd As OleDbCommand
+                conn.Open()
+                cmd = New OleDbCommand(sSQL, conn)
+                For Each value As Object In values
+                    cmd.Parameters.AddWithValue("?", value)
+                Next
+                Dim lTotal As Long = cmd.ExecuteNonQuery()
+                conn.Close()
+                Return (lTotal)
+            End Using
         Catch ex As Exception
             MsgBox("Мэдээллийн санд алдаа гарлаа!!! Та програмисттай холбогдоно уу!" & vbCr & ex.Message)
             Return (-1)

@@ -8,6 +8,8 @@
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
+        Implements IDisposable
+
         Friend ReadOnly Connection As SqliteConnection
 
         Shared Sub New()
@@ -29,6 +31,10 @@ Namespace Global.System.Data.OleDb
 
         Public Sub Close()
             Connection.Close()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Connection.Dispose()
         End Sub
     End Class
 
