@@ -7,7 +7,7 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Public Class Form1
     Dim dadpt As New OleDbDataAdapter
-    Dim grd As Boolean = False
+    Dim gridLoaded As Boolean = False
     Dim Code As String = ""
 
     ''' <summary>
@@ -87,7 +87,7 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
                     Else
                         RadioISCO.Checked = True
                     End If
-                ' Same steps as BtnToggle_Click. Keep both in step so the label, the toggle flag
+                ' Same steps as LblToggle_Click. Keep both in step so the label, the toggle flag
                 ' and the heights agree.
                 Case "200"
                     If toggle = False Then
@@ -121,9 +121,9 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
         grid1.Columns(1).HeaderText = "Тайлбар"
         grid1.Columns(1).Width = grid1.Width - 80
         grid1.Refresh()
-        ' Until this is True, grid1_CurrentCellChanged1 ignores cell changes, so the tree is not
+        ' Until this is True, grid1_CurrentCellChanged ignores cell changes, so the tree is not
         ' refreshed while the grid is first being set up.
-        grd = True
+        gridLoaded = True
         TreeView1.ExpandAll()
         ' Levels writes into this fixed four-deep chain of Nodes(0). The designer builds exactly
         ' one node per level, and these lines clear its placeholder texts.
@@ -232,7 +232,7 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     ''' Lists every code of the chosen classification and updates the Alt+M hint to name the other
     ''' one.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioISIC.CheckedChanged
+    Private Sub RadioISIC_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioISIC.CheckedChanged
 
         Dim conn As OleDbConnection = getConnection()
         Dim source As DataSet = New DataSet
@@ -269,8 +269,8 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     ''' <summary>
     ''' Only refreshes the tree and notes when there are rows and the form has finished loading.
     ''' </summary>
-    Private Sub grid1_CurrentCellChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles grid1.CurrentCellChanged
-        If grid1.RowCount > 0 And grd = True Then
+    Private Sub grid1_CurrentCellChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles grid1.CurrentCellChanged
+        If grid1.RowCount > 0 And gridLoaded = True Then
             grid1.Refresh()
             Levels()
         End If
@@ -505,7 +505,7 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     ''' False while the saved lists are shown. Flipped by clicking LblToggle and by Alt+S.
     ''' </summary>
     Dim toggle As Boolean
-    Private Sub BtnToggle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblToggle.Click
+    Private Sub LblToggle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblToggle.Click
         If toggle = False Then
             LblToggle.Text = "Бичлэг нээх Alt+S"
             SplitContainer2.Hide()
