@@ -281,22 +281,22 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
         Dim source As DataSet = New DataSet
         Dim table As DataTable = New DataTable
         Dim strsql As String
-        Dim rowpostition As Int16 = 0
+        Dim rowposition As Int16 = 0
         ' With an empty result there is nothing to show, and the tree and notes keep their old
         ' text.
         If grid1.RowCount = 0 Then Exit Sub
         ' CurrentRow can be Nothing. The catch then falls back to row 0.
         Try
             If grid1.CurrentRow.Index > -1 Then
-                rowpostition = grid1.CurrentRow.Index
+                rowposition = grid1.CurrentRow.Index
             End If
         Catch ex As Exception
-            rowpostition = 0
+            rowposition = 0
         End Try
         If RadioISIC.Checked = True Then
             strsql = "SELECT ISIC41.Level1 +'. '+ ISIC41.DescMon as L1, ISIC42.Level2 + '. ' + ISIC42.DescMon as L2, ISIC43.Level3 +'. '+ ISIC43.DescMon as L3, ISIC44.Level4, isic44.Metadata FROM ISIC43 INNER JOIN (ISIC42 INNER JOIN (ISIC41 INNER JOIN ISIC44 ON ISIC41.Level1 = ISIC44.Level1) ON ISIC42.Level2 = ISIC44.Level2) ON ISIC43.Level3 = ISIC44.Level3 WHERE (((ISIC44.Level4)=?));"
             dadpt = New OleDbDataAdapter(strsql, conn)
-            dadpt.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(grid1.Item(0, rowpostition).Value))
+            dadpt.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(grid1.Item(0, rowposition).Value))
             dadpt.Fill(source, strsql)
             table = source.Tables(0)
             ' When no row matches, the tree, notes and Code keep the values of the previous
@@ -307,14 +307,14 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
                 TreeView1.Nodes(0).Nodes(0).Nodes(0).Text = source.Tables(0).Rows(0)("L3")
                 ' The level-4 line comes from the grid row, not the query, so it shows exactly
                 ' what the user selected.
-                TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0).Text = grid1.Item(0, rowpostition).Value & ". " & grid1.Item(1, rowpostition).Value & vbCr
-                Code = grid1.Item(0, rowpostition).Value
+                TreeView1.Nodes(0).Nodes(0).Nodes(0).Nodes(0).Text = grid1.Item(0, rowposition).Value & ". " & grid1.Item(1, rowposition).Value & vbCr
+                Code = grid1.Item(0, rowposition).Value
                 RichTextBox1.Text = source.Tables(0).Rows(0)("Metadata").ToString
             End If
         ElseIf RadioISCO.Checked Then
             strsql = "SELECT ISCO87.Level1 + '. ' +ISCO81.DescMon as L1, ISCO87.Level2+'. '+ISCO82.DescMon as L2, ISCO87.Level3+'. '+ISCO83.DescMon as L3, ISCO87.Level4, ISCO87.Level4, ISCO84.DescMon as L4, ISCO87.Level5, isco84.Metadata as Metadata FROM ISCO84 INNER JOIN (ISCO83 INNER JOIN (ISCO82 INNER JOIN (ISCO81 INNER JOIN ISCO87 ON ISCO81.Level1 = ISCO87.Level1) ON ISCO82.Level2 = ISCO87.Level2) ON ISCO83.Level3 = ISCO87.Level3) ON ISCO84.Level4 = ISCO87.Level4 WHERE (((ISCO87.Level5)=?));"
             dadpt = New OleDbDataAdapter(strsql, conn)
-            dadpt.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(grid1.Item(0, rowpostition).Value))
+            dadpt.SelectCommand.Parameters.AddWithValue("?", Convert.ToString(grid1.Item(0, rowposition).Value))
             dadpt.Fill(source, strsql)
             table = source.Tables(0)
             ' When no row matches, the tree, notes and Code keep the values of the previous
@@ -345,7 +345,7 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     ''' 255 move up by 848, so 192 becomes 1040 and 255 becomes 1103. Six lower codes have their own
     ''' mapping, and every other character passes through unchanged.
     ''' </summary>
-    Function ArialMon_to_Arial(ByVal ActiveDocument As String) As String
+    Function ArialMon_to_Arial(ByVal sText As String) As String
         Dim i As Integer
         Dim EnglishChar As String
         Dim ASCIIchar As Integer
@@ -353,8 +353,8 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
         Dim TempArialMonStr As String = ""
         Dim TempArialMonEd As String = ""
 
-        For i = 1 To ActiveDocument.Length
-            EnglishChar = Mid(ActiveDocument, i, 1)
+        For i = 1 To sText.Length
+            EnglishChar = Mid(sText, i, 1)
             ASCIIchar = AscW(EnglishChar)
 
             Select Case ASCIIchar
