@@ -104,7 +104,6 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
                         SplitContainer1.Height = SplitContainer1.Height - SplitContainer2.Height
                     End If
             End Select
-        Else
         End If
         ' Every message, hotkeys included, still goes to the base handler.
         MyBase.WndProc(m)
@@ -141,8 +140,6 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        Dim ikey As Integer
-        ikey = Asc(e.KeyChar)
         ' Each key is converted as it is typed, so the box and the search queries only see
         ' converted characters.
         e.KeyChar = ArialMon_to_Arial(e.KeyChar)
@@ -479,22 +476,20 @@ Public Shared Function UnregisterHotKey(ByVal hwnd As System.IntPtr, _
     End Sub
 
     Private Sub BtnDelISIC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelISIC.Click
-        Dim num As Long
         If GridISIC1.RowCount > 0 Then
             ' Deletes only when the current cell is selected, using the code in column 0 of its
             ' row. The list is then reloaded.
             If GridISIC1.CurrentCell.Selected = True Then
-                num = ExecuteSQLWithParams("Delete from Saved where iClass=1 and Code=?", Convert.ToString(GridISIC1.Item(0, GridISIC1.CurrentRow.Index).Value))
+                ExecuteSQLWithParams("Delete from Saved where iClass=1 and Code=?", Convert.ToString(GridISIC1.Item(0, GridISIC1.CurrentRow.Index).Value))
                 GridISIC()
             End If
         End If
     End Sub
 
     Private Sub BtnDelISCO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnDelISCO.Click
-        Dim num As Long
         If GridISCO1.RowCount > 0 Then
             If GridISCO1.CurrentCell.Selected = True Then
-                num = ExecuteSQLWithParams("Delete from Saved where iClass=2 and Code=?", Convert.ToString(GridISCO1.Item(0, GridISCO1.CurrentRow.Index).Value))
+                ExecuteSQLWithParams("Delete from Saved where iClass=2 and Code=?", Convert.ToString(GridISCO1.Item(0, GridISCO1.CurrentRow.Index).Value))
                 GridISCO()
             End If
         End If
